@@ -623,4 +623,42 @@ Namespace DrareNexLiveServer
             Me.JobSyncUpdateByDestinationAgentResult = JobSyncUpdateByDestinationAgentResult
         End Sub
     End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="JobSyncInsertResponse", WrapperNamespace:="http://tempuri.org/", IsWrapped:=True)>  _
+    Public Class JobSyncInsertResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=0)>  _
+        Public JobSyncInsertResult As Integer
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+        
+        Public Sub New(ByVal JobSyncInsertResult As Integer)
+            MyBase.New
+            Me.JobSyncInsertResult = JobSyncInsertResult
+        End Sub
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="JobSyncUpdateResponse", WrapperNamespace:="http://tempuri.org/", IsWrapped:=True)>  _
+    Public Class JobSyncUpdateResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=0)>  _
+        Public JobSyncUpdateResult As Integer
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+        
+        Public Sub New(ByVal JobSyncUpdateResult As Integer)
+            MyBase.New
+            Me.JobSyncUpdateResult = JobSyncUpdateResult
+        End Sub
+    End Class
 End Namespace
