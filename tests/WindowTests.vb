@@ -28,4 +28,56 @@ Public Class WindowTests
         Assert.IsNull(Form.RecordsetFromXMLString("not xml"))
     End Sub
 
+    <Test>
+    Public Sub RunImportBringsInEnquiriesAnswersAndCommentsOnce()
+        Db.Reset(5)
+        Dim CompanyID As Integer = Db.Scalar("SELECT CompanyID FROM tblCompany")
+        Db.Scalar("INSERT INTO tblJob (JobRefID) VALUES ('R1')")
+        Dim JobID As Integer = Db.Scalar("SELECT MAX(JobID) FROM tblJob")
+        Using Live As New LiveStandIn(
+            "<Enquiries><MoverCompanyID>5</MoverCompanyID><FirstName>Ann</FirstName><Surname>Lee</Surname><EntryDate>2026-12-01T00:00:00</EntryDate><Directions>By the church</Directions></Enquiries>" &
+            "<Enquiries><MoverCompanyID>5</MoverCompanyID><FirstName>Bob</FirstName><Surname>Ray</Surname></Enquiries>" &
+            "<Enquiries><MoverCompanyID>6</MoverCompanyID><FirstName>Not</FirstName><Surname>Ours</Surname></Enquiries>" &
+            "<Answers><MoverCompanyID>5</MoverCompanyID><JobID>" & JobID & "</JobID><JobQualityControlQuestion>On time?</JobQualityControlQuestion><JobQualityControlAnswer>Yes</JobQualityControlAnswer><JobQualityControlAnswerScore>9</JobQualityControlAnswerScore></Answers>" &
+            "<Comments><MoverCompanyID>5</MoverCompanyID><JobID>" & JobID & "</JobID><Comments>Careful with the piano</Comments></Comments>")
+            Dim Form As New WindowsApplication1.DrareNexLive
+
+            Form.RunImport("DrareNexSQL")
+
+            Assert.AreEqual(2, Db.Scalar("SELECT COUNT(*) FROM tblClient WHERE CompanyID = ?", CompanyID))
+            Assert.AreEqual("By the church", Db.Scalar("SELECT DirectionNotes FROM tblClient WHERE Surname = 'Lee'"))
+            Assert.AreEqual(New Date(2026, 12, 1), Db.Scalar("SELECT EntryDate FROM tblClient WHERE Surname = 'Lee'"))
+            Assert.AreEqual(1, Db.Scalar("SELECT COUNT(*) FROM tblClient WHERE Surname = 'Ray'"))
+            Assert.AreEqual(9, Db.Scalar("SELECT JobQualityControlAnswerScore FROM tblJobQualityControl WHERE JobID = ? AND JobQualityControlAnswer = 'Yes'", JobID))
+            Assert.AreEqual(True, Db.Scalar("SELECT QualityProcessed FROM tblJob WHERE JobID = ?", JobID))
+            Assert.AreEqual("Careful with the piano", Db.Scalar("SELECT QualityClientFeedback FROM tblJob WHERE JobID = ?", JobID))
+
+            Form.RunImport("DrareNexSQL")
+
+            Assert.AreEqual(2, Db.Scalar("SELECT COUNT(*) FROM tblClient"))
+            Assert.AreEqual(1, Db.Scalar("SELECT COUNT(*) FROM tblJobQualityControl"))
+        End Using
+    End Sub
+
+    <Test>
+    Public Sub QuestionsToXmlUploadsTheThreeTablesAsAdoXml()
+        Db.Reset(5)
+        Db.Scalar("INSERT INTO tblQualityControlQuestion (QualityControlQuestion) VALUES ('Were the packers on time?')")
+        Db.Scalar("INSERT INTO tblQualityControlQuestionType (QualityControlQuestionType) VALUES ('Yes or no')")
+        Db.Scalar("INSERT INTO tblQualityControlQuestionTypeAnswer (QualityControlQuestionTypeAnswer) VALUES ('Yes'), ('No')")
+        Using Live As New LiveStandIn("")
+            Dim Form As New WindowsApplication1.DrareNexLive
+
+            Form.QuestionsToXml("DrareNexSQL")
+
+            Dim Kept As DataRow = Live.Data().Tables("Questions").Select("MoverCompanyID = 5").Single()
+            Dim Questions As ADODB.Recordset = Form.RecordsetFromXMLString(Kept("QuestionsXML"))
+            Assert.AreEqual("Were the packers on time?", Questions.Fields("QualityControlQuestion").Value)
+            Assert.AreEqual("Yes or no", Form.RecordsetFromXMLString(Kept("QuestionTypesXML")).Fields("QualityControlQuestionType").Value)
+            Dim Answers As ADODB.Recordset = Form.RecordsetFromXMLString(Kept("AnswersTypeXML"))
+            Answers.MoveNext()
+            Assert.AreEqual("No", Answers.Fields("QualityControlQuestionTypeAnswer").Value)
+        End Using
+    End Sub
+
 End Class

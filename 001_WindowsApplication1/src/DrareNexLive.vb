@@ -16,9 +16,9 @@ Public Class DrareNexLive
     ' prototype of some .NET functions to be correct.
 
     ' .Net component function SQLDataSources
-    Private Declare Function SQLDataSources Lib "ODBC32.DLL" Alias "SQLDataSources" (ByVal henv As Integer, ByVal fDirection As Short, <System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.VBByRefStr)> ByRef szDSN As String, ByVal cbDSNMax As Short, ByRef pcbDSN As Short, <System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.VBByRefStr)> ByRef szDescription As String, ByVal cbDescriptionMax As Short, ByRef pcbDescription As Short) As Short
+    Private Declare Function SQLDataSources Lib "ODBC32.DLL" Alias "SQLDataSources" (ByVal henv As IntPtr, ByVal fDirection As Short, <System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.VBByRefStr)> ByRef szDSN As String, ByVal cbDSNMax As Short, ByRef pcbDSN As Short, <System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.VBByRefStr)> ByRef szDescription As String, ByVal cbDescriptionMax As Short, ByRef pcbDescription As Short) As Short
     ' .Net component function SQLAllocEnv
-    Private Declare Function SQLAllocEnv Lib "ODBC32.DLL" Alias "SQLAllocEnv" (ByRef env As Integer) As Short
+    Private Declare Function SQLAllocEnv Lib "ODBC32.DLL" Alias "SQLAllocEnv" (ByRef env As IntPtr) As Short
     ' .Net component function SQLConfigDataSource
     Private Declare Function SQLConfigDataSource Lib "ODBCCP32.DLL" Alias "SQLConfigDataSource" (ByVal hwndParent As Integer, ByVal ByValfRequest As Integer, <System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.VBByRefStr)> ByRef lpszDriver As String, <System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.VBByRefStr)> ByRef lpszAttributes As String) As Integer
 
@@ -38,7 +38,7 @@ Public Class DrareNexLive
 
         ' declare input and output parameters
         Dim iRet As Short, sDSN As String, iDSNLen As Short
-        Dim sDesc As String, iDescr As Short, henv As Integer
+        Dim sDesc As String, iDescr As Short, henv As IntPtr
 
         On Error GoTo ErrGetODBCName
 
@@ -59,11 +59,11 @@ Public Class DrareNexLive
                 sDSN = sDSN.Trim
                 sDesc = sDesc.Trim
 
-                ' Substring(0, 10) raises an error on names shorter than 10 characters, so the
+                ' Substring(0, 11) raises an error on names shorter than 11 characters, so the
                 ' length is checked first. The match is case-sensitive: "DrareNexSQL2" matches,
                 ' "drarenexsql" does not.
-                If sDSN.Length >= 10 Then
-                    If sDSN.Substring(0, 10) = "DrareNexSQL" Then
+                If sDSN.Length >= 11 Then
+                    If sDSN.Substring(0, 11) = "DrareNexSQL" Then
 
                         EventLog.WriteEntry("DrareNexLive", "DrareNex Live connected to DSN " & sDSN & " version 1.0.9")
                         ' RunImport traps its own errors and returns normally, so a failure in one

@@ -24,6 +24,15 @@ Public Enum PersistFormatEnum
     adPersistXML = 1
 End Enum
 
+Public Enum DataTypeEnum
+    adInteger = 3
+    adDouble = 5
+    adCurrency = 6
+    adDate = 7
+    adBoolean = 11
+    adVarWChar = 202
+End Enum
+
 Public Class Connection
     Friend Odbc As OdbcConnection
 
@@ -106,6 +115,16 @@ Public Class Fields
         End Get
     End Property
 
+    ' Defines a field of a recordset that Open then opens with no source and no rows.
+    Public Sub Append(ByVal Name As String, ByVal Type As DataTypeEnum)
+        If Owner.Table Is Nothing Then Owner.Table = New DataTable
+        Owner.Table.Columns.Add(Name, FieldTypes(Type))
+    End Sub
+
+    Private Shared ReadOnly FieldTypes As New Dictionary(Of DataTypeEnum, Type) From {
+        {DataTypeEnum.adInteger, GetType(Integer)}, {DataTypeEnum.adDouble, GetType(Double)}, {DataTypeEnum.adCurrency, GetType(Decimal)},
+        {DataTypeEnum.adDate, GetType(Date)}, {DataTypeEnum.adBoolean, GetType(Boolean)}, {DataTypeEnum.adVarWChar, GetType(String)}}
+
     ' By ordinal, or by name whatever its case.
     Default Public ReadOnly Property Item(ByVal Index As Object) As Field
         Get
@@ -144,13 +163,15 @@ Public Class Recordset
         End Get
     End Property
 
-    ' Source is SQL text run on ActiveConnection, or a Stream that holds ADO's persisted XML.
-    Public Sub Open(ByVal Source As Object, Optional ByVal ActiveConnection As Object = Nothing, Optional ByVal CursorType As CursorTypeEnum = CursorTypeEnum.adOpenUnspecified, Optional ByVal LockType As LockTypeEnum = LockTypeEnum.adLockUnspecified, Optional ByVal Options As Integer = -1)
+    ' Source is SQL text run on ActiveConnection, a Stream that holds ADO's persisted XML, or
+    ' nothing for the appended fields.
+    Public Sub Open(Optional ByVal Source As Object = Nothing, Optional ByVal ActiveConnection As Object = Nothing, Optional ByVal CursorType As CursorTypeEnum = CursorTypeEnum.adOpenUnspecified, Optional ByVal LockType As LockTypeEnum = LockTypeEnum.adLockUnspecified, Optional ByVal Options As Integer = -1)
         Position = 0
         If TypeOf Source Is Stream Then
             Table = PersistedXml.Read(DirectCast(Source, Stream).ReadText())
             Return
         End If
+        If Source Is Nothing Then Return
         Connection = DirectCast(ActiveConnection, Connection)
         BaseTable = Text.RegularExpressions.Regex.Match(CStr(Source), "\bFROM\s+\[?(\w+)", Text.RegularExpressions.RegexOptions.IgnoreCase).Groups(1).Value
         Table = New DataTable
