@@ -1,6 +1,6 @@
 Imports System.ServiceProcess
 Imports System.Data.Linq.Mapping
-Imports DrareNexLiveLinker.DrareNexLiveServer
+Imports WindowsApplication1.DrareNexLiveServer
 
 Partial Public Class DrareNexLiveLinker
     Inherits System.ServiceProcess.ServiceBase
@@ -9,11 +9,11 @@ Partial Public Class DrareNexLiveLinker
     ''' Scans the ODBC data sources and runs an import for each one whose name starts with
     ''' "DrareNexSQL".
     ''' </summary>
-    Private Sub Timer_Elapsed(sender As Object, e As System.Timers.ElapsedEventArgs)
+    Private Sub Timer_Elapsed(sender As Object, e As System.Timers.ElapsedEventArgs) Handles Timer.Elapsed
 
         On Error GoTo MyEventLogError
 
-        Dim hEnv As Integer 'VB ENV HANDLE
+        Dim hEnv As IntPtr 'VB ENV HANDLE
         Dim DsName As String
         Dim Ret As Integer
         Dim DSStr As String
@@ -45,9 +45,9 @@ Partial Public Class DrareNexLiveLinker
                 DsName = DsName.Trim()
                 Desc = Desc.Trim()
                 ' The length check keeps Substring from throwing on names shorter than the
-                ' ten-character "DrareNexSQL" prefix.
-                If DsName.Length >= 10 Then
-                    If DsName.Substring(0, 10) = "DrareNexSQL" Then
+                ' eleven-character "DrareNexSQL" prefix.
+                If DsName.Length >= 11 Then
+                    If DsName.Substring(0, 11) = "DrareNexSQL" Then
                         MMLEventLog.WriteEntry("DrareNex Live connected to DSN " + DsName + " version 2.00.0001")
                         RunImport(DsName)
                     End If

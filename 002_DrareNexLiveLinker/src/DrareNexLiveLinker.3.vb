@@ -1,4 +1,4 @@
-Imports DrareNexLiveLinker.DrareNexLiveServer
+Imports WindowsApplication1.DrareNexLiveServer
 Imports System.Data.SqlClient
 
 Partial Public Class DrareNexLiveLinker

@@ -3,7 +3,7 @@ Imports System.Web
 Imports System.Net.Mail
 Imports System.Xml
 Imports System.Timers
-Imports DrareNexLiveLinker.DrareNexLiveServer
+Imports WindowsApplication1.DrareNexLiveServer
 
 Partial Public Class DrareNexLiveLinker
     Inherits System.ServiceProcess.ServiceBase

@@ -1,4 +1,4 @@
-Imports DrareNexLiveLinker.DrareNexLiveServer
+Imports WindowsApplication1.DrareNexLiveServer
 Imports ADODB
 Imports Microsoft.Win32
 
@@ -19,8 +19,8 @@ Partial Public Class DrareNexLiveLinker
     Private MMLEventLog As New EventLog
     Private components As System.ComponentModel.IContainer
     Friend WithEvents Timer As System.Timers.Timer
-    Private Declare Function SQLDataSources Lib "ODBC32.DLL" (ByVal henv As Integer, ByVal fDirection As Short, ByVal szDSN As String, ByVal cbDSNMax As Short, ByRef pcbDSN As Short, ByVal szDescription As String, ByVal cbDescriptionMax As Short, ByRef pcbDescription As Short) As Short
-    Private Declare Function SQLAllocEnv Lib "ODBC32.DLL" (ByRef env As Integer) As Short
+    Private Declare Function SQLDataSources Lib "ODBC32.DLL" (ByVal henv As IntPtr, ByVal fDirection As Short, ByVal szDSN As String, ByVal cbDSNMax As Short, ByRef pcbDSN As Short, ByVal szDescription As String, ByVal cbDescriptionMax As Short, ByRef pcbDescription As Short) As Short
+    Private Declare Function SQLAllocEnv Lib "ODBC32.DLL" (ByRef env As IntPtr) As Short
     Private Declare Function SQLConfigDataSource Lib "ODBCCP32.DLL" (ByVal hwndParent As Integer, ByVal ByValfRequest As Integer, ByVal lpszDriver As String, ByVal lpszAttributes As String) As Integer
 
 
@@ -50,7 +50,7 @@ Partial Public Class DrareNexLiveLinker
         Dim DSN As String
         Dim DR As String
         Dim Response As Short
-        Dim henv As Integer ' Handle Environment Variable
+        Dim henv As IntPtr ' Handle Environment Variable
         Dim DSNItem As String
         Dim DSNDesc As String
         Dim I As Integer
@@ -81,11 +81,11 @@ Partial Public Class DrareNexLiveLinker
                 DSN = DSN.Trim
                 DR = DR.Trim
 
-                ' The name must have at least 10 characters before Substring(0, 10) is safe. For
+                ' The name must have at least 11 characters before Substring(0, 11) is safe. For
                 ' example "DrareNexSQL2" passes on to the prefix test, while a shorter name like
                 ' "DrareNex" is skipped.
-                If DSN.Length >= 10 Then
-                    If DSN.Substring(0, 10) = "DrareNexSQL" Then
+                If DSN.Length >= 11 Then
+                    If DSN.Substring(0, 11) = "DrareNexSQL" Then
                         MMLEventLog.WriteEntry("DrareNex Live connected to DSN " + DSN + " version 2.00.0001")
                         QuestionsToXml(DSN)
                     End If

@@ -6,7 +6,7 @@ Public Class LinqToSqlLocal
     ''' One DataContext serves every query and procedure call made through this instance. It is
     ''' created with the instance, so a new instance is needed to pick up a changed connection.
     ''' </summary>
-    Private dc As New DrareNexSQLLocalDataContext(DBMLConnectionString("DrareNexSQL"))
+    Private dc As New DrareNexSQLLocalDataContext(DrareNexLiveLinker.DBMLConnectionString("DrareNexSQL"))
     ''' <summary>
     ''' Every update method passes this shared field to its procedure as the output parameter and
     ''' then reads it back. Two updates running at once on one instance would overwrite each other's

@@ -1,0 +1,75 @@
+' The Windows service's jobs, through its own members as ServiceBase calls them.
+<TestFixture>
+Public Class ServiceTests
+
+    Private Shared Sub Invoke(ByVal Service As DrareNexLiveLinker.DrareNexLiveLinker, ByVal Member As String, ByVal ParamArray Args As Object())
+        GetType(DrareNexLiveLinker.DrareNexLiveLinker).GetMethod(Member, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Service, Args)
+    End Sub
+
+    Private Shared Function Timer(ByVal Service As DrareNexLiveLinker.DrareNexLiveLinker) As Timers.Timer
+        Return GetType(DrareNexLiveLinker.DrareNexLiveLinker).GetProperty("Timer", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Service)
+    End Function
+
+    ' The messages of Mono's local event log, one file an entry, oldest first.
+    Private Shared Function Logged() As String()
+        Dim Folder As String = IO.Path.Combine(Environment.GetEnvironmentVariable("MONO_EVENTLOG_TYPE").Substring("local:".Length), "DrareNexLiveLog")
+        If Not IO.Directory.Exists(Folder) Then Return {}
+        Return (From File In IO.Directory.GetFiles(Folder, "*.log") Order By CInt(IO.Path.GetFileNameWithoutExtension(File))
+                Select IO.File.ReadAllLines(File).Last().TrimEnd(Chr(0))).ToArray()
+    End Function
+
+    <Test>
+    Public Sub StartUploadsTheQuestionsAndSwitchesTheTimerOn()
+        Db.Reset(5)
+        Db.Scalar("INSERT INTO tblQualityControlQuestion (QualityControlQuestion) VALUES ('Were the packers on time?')")
+        Using Live As New LiveStandIn("")
+            Dim Service As New DrareNexLiveLinker.DrareNexLiveLinker
+            Dim Before As Integer = Logged().Length
+
+            Invoke(Service, "OnStart", New Object() {New String() {}})
+
+            Dim Kept As DataRow = Live.Data().Tables("Questions").Select("MoverCompanyID = 5").Single()
+            StringAssert.Contains("Were the packers on time?", Kept("QuestionsXML"))
+            Dim Lines As String() = Logged().Skip(Before).ToArray()
+            StringAssert.StartsWith("DrareNex Live service started", Lines(0))
+            Assert.IsTrue(Lines.Any(Function(l) l.StartsWith("DrareNex Live upload job questions for 5 response: Kept")))
+            Assert.IsTrue(Timer(Service).Enabled)
+            Timer(Service).Enabled = False
+        End Using
+    End Sub
+
+    <Test>
+    Public Sub TickImportsAndLogsEachClientWithItsNewClientID()
+        Db.Reset(5)
+        Using Live As New LiveStandIn(
+            "<Enquiries><MoverCompanyID>5</MoverCompanyID><FirstName>Ann</FirstName><Surname>Lee</Surname><DCompanyName>Lee Ltd</DCompanyName></Enquiries>" &
+            "<Comments><MoverCompanyID>5</MoverCompanyID><JobID>1</JobID><Comments>Fine</Comments></Comments>")
+            Dim Service As New DrareNexLiveLinker.DrareNexLiveLinker
+            Dim Before As Integer = Logged().Length
+
+            Invoke(Service, "Timer_Elapsed", Nothing, Nothing)
+
+            Dim ClientID As Integer = Db.Scalar("SELECT ClientID FROM tblClient WHERE Surname = 'Lee' AND DCompanyName = 'Lee Ltd'")
+            CollectionAssert.Contains(Logged().Skip(Before).ToArray(), "DrareNex Live imported Client ID " & ClientID & " - Ann Lee")
+            Assert.IsTrue(Timer(Service).Enabled)
+            Timer(Service).Enabled = False
+        End Using
+    End Sub
+
+    <Test>
+    Public Sub StopSwitchesTheTimerOff()
+        Dim Service As New DrareNexLiveLinker.DrareNexLiveLinker
+        Timer(Service).Enabled = True
+
+        Invoke(Service, "OnStop")
+
+        Assert.IsFalse(Timer(Service).Enabled)
+    End Sub
+
+    <Test>
+    Public Sub ConnectionStringComesFromTheDataSourcesRegistryValues()
+        Assert.AreEqual("Server=localhost; Database=DrareNexSQL;Trusted_Connection=True;", DrareNexLiveLinker.DrareNexLiveLinker.DBMLConnectionString("DrareNexSQL"))
+        Assert.AreEqual("Server=NotFound; Database=NotFound;Trusted_Connection=True;", DrareNexLiveLinker.DrareNexLiveLinker.DBMLConnectionString("NoSuchSource"))
+    End Sub
+
+End Class
