@@ -41,9 +41,13 @@ Public Class ServiceTests
     <Test>
     Public Sub TickImportsAndLogsEachClientWithItsNewClientID()
         Db.Reset(5)
+        ' A job already marked processed: setting the flag again changes nothing and must not stop the import.
+        Db.Scalar("INSERT INTO tblJob (JobRefID, QualityProcessed) VALUES ('R2', 1)")
+        Dim JobID As Integer = Db.Scalar("SELECT MAX(JobID) FROM tblJob")
         Using Live As New LiveStandIn(
             "<Enquiries><MoverCompanyID>5</MoverCompanyID><FirstName>Ann</FirstName><Surname>Lee</Surname><DCompanyName>Lee Ltd</DCompanyName></Enquiries>" &
-            "<Comments><MoverCompanyID>5</MoverCompanyID><JobID>1</JobID><Comments>Fine</Comments></Comments>")
+            "<Answers><MoverCompanyID>5</MoverCompanyID><JobID>" & JobID & "</JobID><JobQualityControlAnswer>No</JobQualityControlAnswer></Answers>" &
+            "<Comments><MoverCompanyID>5</MoverCompanyID><JobID>" & JobID & "</JobID><Comments>Fine</Comments></Comments>")
             Dim Service As New DrareNexLiveLinker.DrareNexLiveLinker
             Dim Before As Integer = Logged().Length
 
@@ -51,6 +55,8 @@ Public Class ServiceTests
 
             Dim ClientID As Integer = Db.Scalar("SELECT ClientID FROM tblClient WHERE Surname = 'Lee' AND DCompanyName = 'Lee Ltd'")
             CollectionAssert.Contains(Logged().Skip(Before).ToArray(), "DrareNex Live imported Client ID " & ClientID & " - Ann Lee")
+            Assert.AreEqual("No", Db.Scalar("SELECT JobQualityControlAnswer FROM tblJobQualityControl WHERE JobID = ?", JobID))
+            Assert.AreEqual("Fine", Db.Scalar("SELECT QualityClientFeedback FROM tblJob WHERE JobID = ?", JobID))
             Assert.IsTrue(Timer(Service).Enabled)
             Timer(Service).Enabled = False
         End Using

@@ -218,6 +218,11 @@ Public Class Recordset
                     Names.Add(Column.ColumnName)
                     Command.Parameters.AddWithValue("@p" & Names.Count, Row(Column))
                 Next
+                ' A row whose values are as they were is left as it stands.
+                If Names.Count = 0 Then
+                    Row.AcceptChanges()
+                    Return
+                End If
                 If Row.RowState = DataRowState.Added Then
                     Command.CommandText = "INSERT INTO " & BaseTable & " (" & String.Join(", ", Names) & ") VALUES (" & String.Join(", ", Names.ConvertAll(Function(n) "?")) & ")"
                 Else
