@@ -107,7 +107,8 @@ Public Class LiveService
 
     Public Function JobSyncInsert(ByVal request As JobSyncInsertRequest) As JobSyncInsertResponse Implements Service1Soap.JobSyncInsert
         Dim Row As DataRow = Jobs.NewRow()
-        Row("JobID") = If(Jobs.Compute("MAX(JobID)", ""), 0) + 1
+        Dim LastJobID As Object = Jobs.Compute("MAX(JobID)", "")
+        Row("JobID") = If(IsDBNull(LastJobID), 1, LastJobID + 1)
         Jobs.Rows.Add(WriteMembers(request, Row))
         Save()
         Return New JobSyncInsertResponse(Row("JobID"))
