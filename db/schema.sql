@@ -374,13 +374,16 @@ CREATE TABLE tblQualityControlQuestionTypeAnswer (
 );
 
 -- The mover numbers of a job's agents are their short names in tblAgent. A job with no origin
--- agent was entered here, so its origin mover is this company.
+-- agent was entered here, so its origin mover is this company. MoverID gives them as INT, where
+-- a CAST would give BIGINT.
+CREATE FUNCTION MoverID(ShortName VARCHAR(10)) RETURNS INT DETERMINISTIC RETURN CAST(ShortName AS INTEGER);
+
 CREATE VIEW qryJobDetailsFull AS
 SELECT j.*,
-    COALESCE(CAST(ao.ShortName AS INTEGER), (SELECT DrareNexCompanyID FROM tblCompany ORDER BY CompanyID LIMIT 1)) AS MoverIDOrigin,
-    CAST(al.ShortName AS INTEGER) AS MoverIDTransit,
-    CAST(ac.ShortName AS INTEGER) AS MoverIDConsolidation,
-    CAST(ad.ShortName AS INTEGER) AS MoverIDDestination
+    COALESCE(MoverID(ao.ShortName), (SELECT DrareNexCompanyID FROM tblCompany ORDER BY CompanyID LIMIT 1)) AS MoverIDOrigin,
+    MoverID(al.ShortName) AS MoverIDTransit,
+    MoverID(ac.ShortName) AS MoverIDConsolidation,
+    MoverID(ad.ShortName) AS MoverIDDestination
 FROM tblJob j
 LEFT JOIN tblAgent ao ON ao.AgentID = j.ShippingAgentID
 LEFT JOIN tblAgent al ON al.AgentID = j.ShippingLineID

@@ -78,4 +78,64 @@ Public Class ServiceTests
         Assert.AreEqual("Server=NotFound; Database=NotFound;Trusted_Connection=True;", DrareNexLiveLinker.DrareNexLiveLinker.DBMLConnectionString("NoSuchSource"))
     End Sub
 
+    <Test>
+    Public Sub TickSendsALocalInternetJobOnce()
+        Db.Reset(5)
+        Db.Scalar("INSERT INTO tblJob (JobRefID, Surname, InternetJob) VALUES ('L1', 'Local', 1)")
+        Dim JobID As Integer = Db.Scalar("SELECT MAX(JobID) FROM tblJob")
+        Using Live As New LiveStandIn("")
+            Dim Service As New DrareNexLiveLinker.DrareNexLiveLinker
+
+            Invoke(Service, "Timer_Elapsed", Nothing, Nothing)
+            Invoke(Service, "Timer_Elapsed", Nothing, Nothing)
+
+            Dim Jobs As DataRow() = Live.Data().Tables("Jobs").Select()
+            Assert.AreEqual(1, Jobs.Length)
+            Assert.AreEqual("5", Jobs(0)("MoverIDOrigin"))
+            Assert.AreEqual(JobID.ToString(), Jobs(0)("JobIDOrigin"))
+            Assert.AreEqual("Local", Jobs(0)("Surname"))
+            Timer(Service).Enabled = False
+        End Using
+    End Sub
+
+    <Test>
+    Public Sub TickMakesALocalJobForAServiceJobOfThisMoverAndSendsItsSectionBack()
+        Db.Reset(5)
+        Using Live As New LiveStandIn("<Jobs><JobID>1</JobID><MoverIDOrigin>7</MoverIDOrigin><JobIDOrigin>30</JobIDOrigin><MoverIDDestination>5</MoverIDDestination>" &
+                                      "<Surname>Far</Surname><Duty>12.5</Duty></Jobs>")
+            Dim Service As New DrareNexLiveLinker.DrareNexLiveLinker
+
+            Invoke(Service, "Timer_Elapsed", Nothing, Nothing)
+
+            Dim JobID As Integer = Db.Scalar("SELECT JobID FROM tblJob WHERE Surname = 'Far' AND Duty = 12.5")
+            Assert.AreEqual(JobID.ToString(), Live.Data().Tables("Jobs").Rows(0)("JobIDDestination"))
+            Db.Scalar("UPDATE tblJob SET ClearedReferenceNo = 'C9'")
+
+            Invoke(Service, "Timer_Elapsed", Nothing, Nothing)
+
+            Assert.AreEqual(1, Db.Scalar("SELECT COUNT(*) FROM tblJob"))
+            Assert.AreEqual("C9", Live.Data().Tables("Jobs").Rows(0)("ClearedReferenceNo"))
+            Timer(Service).Enabled = False
+        End Using
+    End Sub
+
+    <Test>
+    Public Sub TickWritesTheOtherMoversSectionsIntoALinkedJob()
+        Db.Reset(5)
+        Db.Scalar("INSERT INTO tblJob (Surname, Duty) VALUES ('Old', 3)")
+        Dim JobID As Integer = Db.Scalar("SELECT MAX(JobID) FROM tblJob")
+        Using Live As New LiveStandIn("<Jobs><JobID>1</JobID><MoverIDOrigin>7</MoverIDOrigin><JobIDOrigin>30</JobIDOrigin><MoverIDDestination>5</MoverIDDestination>" &
+                                      "<JobIDDestination>" & JobID & "</JobIDDestination><Surname>New</Surname><Vessel>Ship</Vessel><Duty>12.5</Duty></Jobs>")
+            Dim Service As New DrareNexLiveLinker.DrareNexLiveLinker
+
+            Invoke(Service, "Timer_Elapsed", Nothing, Nothing)
+
+            Assert.AreEqual("New", Db.Scalar("SELECT Surname FROM tblJob WHERE JobID = ?", JobID))
+            Assert.AreEqual("Ship", Db.Scalar("SELECT Vessel FROM tblJob WHERE JobID = ?", JobID))
+            Assert.AreEqual(3D, Db.Scalar("SELECT Duty FROM tblJob WHERE JobID = ?", JobID))
+            Assert.AreEqual("3", Live.Data().Tables("Jobs").Rows(0)("Duty"))
+            Timer(Service).Enabled = False
+        End Using
+    End Sub
+
 End Class

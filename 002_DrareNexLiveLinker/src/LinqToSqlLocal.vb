@@ -172,10 +172,10 @@ Public Class LinqToSqlLocal
 
 
     ''' <summary>
-    ''' Maps a partner mover number to the local AgentID. It returns 0 both when no agent matches
-    ''' and when the query throws, so 0 cannot be read as a real agent.
+    ''' Maps a partner mover number, which a job may lack, to the local AgentID. It returns 0 both
+    ''' when no agent matches and when the query throws, so 0 cannot be read as a real agent.
     ''' </summary>
-    Public Function AgentIDByShortName(ByVal intMoverID As Integer) As Integer
+    Public Function AgentIDByShortName(ByVal intMoverID As Integer?) As Integer
 
         Try
 

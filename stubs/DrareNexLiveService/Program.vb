@@ -31,11 +31,14 @@ Public Class LiveService
         AddTable("Answers", "MoverCompanyID JobID JobQualityControlAnswerScore", "", "JobQualityControlQuestion JobQualityControlAnswer")
         AddTable("Comments", "MoverCompanyID JobID", "", "Comments")
         AddTable("Questions", "MoverCompanyID", "", "QuestionsXML QuestionTypesXML AnswersTypeXML").Columns.Remove("HandedOut")
-        ' A job holds JobID and every member of JobSyncInsertRequest, typed as the contract types it.
+        ' A job holds JobID and every member of JobSyncInsertRequest, typed as the service's
+        ' JobSync, which reads JobSyncData, types it (Single, Double, Short where the contract has Decimal or Integer).
         Jobs = Data.Tables.Add("Jobs")
         Jobs.Columns.Add("JobID", GetType(Integer))
         For Each Member As Reflection.FieldInfo In GetType(JobSyncInsertRequest).GetFields()
-            Jobs.Columns.Add(Member.Name, If(Nullable.GetUnderlyingType(Member.FieldType), Member.FieldType))
+            Dim Read As Reflection.PropertyInfo = GetType(DrareNexLiveLinker.JobSync).GetProperty(Member.Name, Reflection.BindingFlags.IgnoreCase Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance)
+            Dim Type As Type = If(Read Is Nothing, Member.FieldType, Read.PropertyType)
+            Jobs.Columns.Add(Member.Name, If(Nullable.GetUnderlyingType(Type), Type))
         Next
         If IO.File.Exists(DataFile) Then Data.ReadXml(DataFile, XmlReadMode.IgnoreSchema)
     End Sub
