@@ -31,8 +31,9 @@ Public Class LiveService
         AddTable("Answers", "MoverCompanyID JobID JobQualityControlAnswerScore", "", "JobQualityControlQuestion JobQualityControlAnswer")
         AddTable("Comments", "MoverCompanyID JobID", "", "Comments")
         AddTable("Questions", "MoverCompanyID", "", "QuestionsXML QuestionTypesXML AnswersTypeXML").Columns.Remove("HandedOut")
-        ' A job holds JobID and every member of JobSyncInsertRequest, typed as the service's
-        ' JobSync, which reads JobSyncData, types it (Single, Double, Short where the contract has Decimal or Integer).
+        ' A job holds JobID and every member of JobSyncInsertRequest, each typed as the service's
+        ' JobSync, which reads JobSyncData, types it: Single, Double or Short where the contract
+        ' has Decimal or Integer.
         Jobs = Data.Tables.Add("Jobs")
         Jobs.Columns.Add("JobID", GetType(Integer))
         For Each Member As Reflection.FieldInfo In GetType(JobSyncInsertRequest).GetFields()
