@@ -33,8 +33,19 @@ Public Enum DataTypeEnum
     adVarWChar = 202
 End Enum
 
+Public Enum ObjectStateEnum
+    adStateClosed = 0
+    adStateOpen = 1
+End Enum
+
 Public Class Connection
     Friend Odbc As OdbcConnection
+
+    Public ReadOnly Property State As ObjectStateEnum
+        Get
+            Return If(Odbc IsNot Nothing AndAlso Odbc.State = ConnectionState.Open, ObjectStateEnum.adStateOpen, ObjectStateEnum.adStateClosed)
+        End Get
+    End Property
 
     Public Sub Open(Optional ByVal ConnectionString As String = "", Optional ByVal UserID As String = "", Optional ByVal Password As String = "", Optional ByVal Options As Integer = -1)
         ' ADO's native code reads the string up to its first NUL, as a name from SQLDataSources has.
@@ -43,7 +54,9 @@ Public Class Connection
         Odbc.Open()
     End Sub
 
+    ' As in ADO, closing a connection that is not open is an error.
     Public Sub Close()
+        If State <> ObjectStateEnum.adStateOpen Then Throw New InvalidOperationException("Operation is not allowed when the object is closed.")
         Odbc.Close()
     End Sub
 End Class
