@@ -35,7 +35,7 @@ Public Class WindowTests
         Db.Scalar("INSERT INTO tblJob (JobRefID) VALUES ('R1')")
         Dim JobID As Integer = Db.Scalar("SELECT MAX(JobID) FROM tblJob")
         Using Live As New LiveStandIn(
-            "<Enquiries><MoverCompanyID>5</MoverCompanyID><FirstName>Ann</FirstName><Surname>Lee</Surname><EntryDate>2026-12-01T00:00:00</EntryDate><Directions>By the church</Directions></Enquiries>" &
+            "<Enquiries><MoverCompanyID>5</MoverCompanyID><FirstName>Ann</FirstName><Surname>Lee</Surname><DFirstName>Ken</DFirstName><EntryDate>2026-12-01T00:00:00</EntryDate><Directions>By the church</Directions></Enquiries>" &
             "<Enquiries><MoverCompanyID>5</MoverCompanyID><FirstName>Bob</FirstName><Surname>Ray</Surname></Enquiries>" &
             "<Enquiries><MoverCompanyID>6</MoverCompanyID><FirstName>Not</FirstName><Surname>Ours</Surname></Enquiries>" &
             "<Answers><MoverCompanyID>5</MoverCompanyID><JobID>" & JobID & "</JobID><JobQualityControlQuestion>On time?</JobQualityControlQuestion><JobQualityControlAnswer>Yes</JobQualityControlAnswer><JobQualityControlAnswerScore>9</JobQualityControlAnswerScore></Answers>" &
@@ -47,6 +47,7 @@ Public Class WindowTests
             Assert.AreEqual(2, Db.Scalar("SELECT COUNT(*) FROM tblClient WHERE CompanyID = ?", CompanyID))
             Assert.AreEqual("By the church", Db.Scalar("SELECT DirectionNotes FROM tblClient WHERE Surname = 'Lee'"))
             Assert.AreEqual(New Date(2026, 12, 1), Db.Scalar("SELECT EntryDate FROM tblClient WHERE Surname = 'Lee'"))
+            Assert.AreEqual("Ken", Db.Scalar("SELECT DFirstName FROM tblClient WHERE Surname = 'Lee'"))
             Assert.AreEqual(1, Db.Scalar("SELECT COUNT(*) FROM tblClient WHERE Surname = 'Ray'"))
             Assert.AreEqual(9, Db.Scalar("SELECT JobQualityControlAnswerScore FROM tblJobQualityControl WHERE JobID = ? AND JobQualityControlAnswer = 'Yes'", JobID))
             Assert.AreEqual(True, Db.Scalar("SELECT QualityProcessed FROM tblJob WHERE JobID = ?", JobID))
@@ -57,6 +58,26 @@ Public Class WindowTests
             Assert.AreEqual(2, Db.Scalar("SELECT COUNT(*) FROM tblClient"))
             Assert.AreEqual(1, Db.Scalar("SELECT COUNT(*) FROM tblJobQualityControl"))
         End Using
+    End Sub
+
+    <Test>
+    Public Sub RunImportOnADataSourceThatWillNotOpenShowsTheErrorAndReturns()
+        ' The message box runs a loop of its own on this thread, in which this timer closes it.
+        Dim Boxes As Integer
+        Dim Closer As New Windows.Forms.Timer With {.Interval = 200}
+        AddHandler Closer.Tick, Sub()
+                                    For Each Box As Windows.Forms.Form In Windows.Forms.Application.OpenForms.Cast(Of Windows.Forms.Form).ToArray()
+                                        Boxes += 1
+                                        Box.Close()
+                                    Next
+                                End Sub
+        Closer.Start()
+        Dim Form As New WindowsApplication1.DrareNexLive
+
+        Form.RunImport("DrareNexSQLGone")
+
+        Closer.Stop()
+        Assert.AreEqual(1, Boxes)
     End Sub
 
     <Test>

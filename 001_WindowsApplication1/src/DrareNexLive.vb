@@ -19,6 +19,8 @@ Public Class DrareNexLive
     Private Declare Function SQLDataSources Lib "ODBC32.DLL" Alias "SQLDataSources" (ByVal henv As IntPtr, ByVal fDirection As Short, <System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.VBByRefStr)> ByRef szDSN As String, ByVal cbDSNMax As Short, ByRef pcbDSN As Short, <System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.VBByRefStr)> ByRef szDescription As String, ByVal cbDescriptionMax As Short, ByRef pcbDescription As Short) As Short
     ' .Net component function SQLAllocEnv
     Private Declare Function SQLAllocEnv Lib "ODBC32.DLL" Alias "SQLAllocEnv" (ByRef env As IntPtr) As Short
+    ' .Net component function SQLFreeEnv
+    Private Declare Function SQLFreeEnv Lib "ODBC32.DLL" Alias "SQLFreeEnv" (ByVal env As IntPtr) As Short
     ' .Net component function SQLConfigDataSource
     Private Declare Function SQLConfigDataSource Lib "ODBCCP32.DLL" Alias "SQLConfigDataSource" (ByVal hwndParent As Integer, ByVal ByValfRequest As Integer, <System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.VBByRefStr)> ByRef lpszDriver As String, <System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.VBByRefStr)> ByRef lpszAttributes As String) As Integer
 
@@ -74,6 +76,7 @@ Public Class DrareNexLive
                 End If
 
             Loop
+            SQLFreeEnv(henv)
         End If
 
         ' This is shown even when no DSN matched and nothing was imported.
@@ -176,14 +179,14 @@ ErrGetODBCName:
         ' Call my externally hosted function to pass the recordset XML to my database
         EventLog.WriteEntry("DrareNexLive", "DrareNex Live upload job questions for " & MoverCompanyID.ToString & " response: " & svc.SetQuestions(MoverCompanyID, QuestionsXML, TypeXML, AnswerXML))
 
-        ' This skips the error message on success. Both paths close the connection.
+        ' This skips the error message on success. Both paths close the connection if it opened.
         GoTo CloseEverything
 
 ErrorHandler:
         MsgBox("DrareNex Live Error reported: " & Err.Description & " (" & Err.Number & " from " & Err.Source & ")")
 
 CloseEverything:
-        adoConnection.Close()
+        If adoConnection.State = 1 Then adoConnection.Close()
     End Sub
 
     ''' <summary>
@@ -267,7 +270,7 @@ CloseEverything:
         ADORec2 = New ADODB.Recordset
         ADORec2.Open("SELECT * FROM tblClient", adoConnection, 1, 3)
 
-        Do While ADORec.EOF = False  'Loop through export records
+        Do While Not ADORec Is Nothing AndAlso ADORec.EOF = False  'Loop through export records
 
             ' Nothing checks for an existing client, so every row the service returns becomes a
             ' new tblClient row.
@@ -305,7 +308,7 @@ CloseEverything:
             ADORec2.Fields("RemovalPeriod").Value = ADORec.Fields("RemovalPeriod").Value
             ADORec2.Fields("DCompanyName").Value = ADORec.Fields("DCompanyname").Value
             ADORec2.Fields("DTitle").Value = ADORec.Fields("DTitle").Value
-            ADORec2.Fields("DFirstName").Value = ADORec.Fields("FirstName").Value
+            ADORec2.Fields("DFirstName").Value = ADORec.Fields("DFirstName").Value
             ADORec2.Fields("DSurname").Value = ADORec.Fields("DSurname").Value
             ADORec2.Fields("DPosition").Value = ADORec.Fields("DPosition").Value
             ADORec2.Fields("DAddress1").Value = ADORec.Fields("DAddress1").Value
@@ -332,7 +335,7 @@ CloseEverything:
 
             ADORec.MoveNext()
         Loop
-        ADORec.Close()
+        If Not ADORec Is Nothing Then ADORec.Close()
         ADORec = Nothing
 
         ADORec2.Close()
@@ -413,7 +416,7 @@ ErrorHandler:
         MsgBox("DrareNex Live Error reported: " & Err.Description & " (" & Err.Number & " from " & Err.Source & ")")
 
 Closedb:
-        adoConnection.Close()
+        If adoConnection.State = 1 Then adoConnection.Close()
     End Sub
     ''' <summary>
     ''' Returns Nothing if the stream cannot be written or the recordset cannot be opened from it.
