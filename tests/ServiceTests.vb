@@ -45,7 +45,7 @@ Public Class ServiceTests
         Db.Scalar("INSERT INTO tblJob (JobRefID, QualityProcessed) VALUES ('R2', 1)")
         Dim JobID As Integer = Db.Scalar("SELECT MAX(JobID) FROM tblJob")
         Using Live As New LiveStandIn(
-            "<Enquiries><MoverCompanyID>5</MoverCompanyID><FirstName>Ann</FirstName><Surname>Lee</Surname><DCompanyName>Lee Ltd</DCompanyName></Enquiries>" &
+            "<Enquiries><MoverCompanyID>5</MoverCompanyID><FirstName>Ann</FirstName><Surname>Lee</Surname><DCompanyName>Lee Ltd</DCompanyName><DFirstName>Ken</DFirstName></Enquiries>" &
             "<Answers><MoverCompanyID>5</MoverCompanyID><JobID>" & JobID & "</JobID><JobQualityControlAnswer>No</JobQualityControlAnswer></Answers>" &
             "<Comments><MoverCompanyID>5</MoverCompanyID><JobID>" & JobID & "</JobID><Comments>Fine</Comments></Comments>")
             Dim Service As New DrareNexLiveLinker.DrareNexLiveLinker
@@ -53,13 +53,29 @@ Public Class ServiceTests
 
             Invoke(Service, "Timer_Elapsed", Nothing, Nothing)
 
-            Dim ClientID As Integer = Db.Scalar("SELECT ClientID FROM tblClient WHERE Surname = 'Lee' AND DCompanyName = 'Lee Ltd'")
+            Dim ClientID As Integer = Db.Scalar("SELECT ClientID FROM tblClient WHERE Surname = 'Lee' AND DCompanyName = 'Lee Ltd' AND DFirstName = 'Ken'")
             CollectionAssert.Contains(Logged().Skip(Before).ToArray(), "DrareNex Live imported Client ID " & ClientID & " - Ann Lee")
             Assert.AreEqual("No", Db.Scalar("SELECT JobQualityControlAnswer FROM tblJobQualityControl WHERE JobID = ?", JobID))
             Assert.AreEqual("Fine", Db.Scalar("SELECT QualityClientFeedback FROM tblJob WHERE JobID = ?", JobID))
             Assert.IsTrue(Timer(Service).Enabled)
             Timer(Service).Enabled = False
         End Using
+    End Sub
+
+    <Test>
+    Public Sub AFailedImportOrJobSynchronisationIsLoggedAndReturns()
+        Db.Reset(5)
+        Db.Scalar("INSERT INTO tblJob (JobRefID, Surname, InternetJob) VALUES ('L1', 'Local', 1)")
+        Dim Service As New DrareNexLiveLinker.DrareNexLiveLinker
+        Dim Before As Integer = Logged().Length
+
+        ' A data source that will not open, then one whose web service is not running.
+        Service.RunImport("DrareNexSQLGone")
+        Service.RunImport("DrareNexSQL")
+
+        Dim Lines As String() = Logged().Skip(Before).ToArray()
+        StringAssert.StartsWith("DrareNex Live Error reported: ", Lines(0))
+        Assert.IsTrue(Lines.Any(Function(l) l.StartsWith("DrareNex Live error synchronising jobs details: ")))
     End Sub
 
     <Test>

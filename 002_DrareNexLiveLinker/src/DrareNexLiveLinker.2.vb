@@ -54,6 +54,7 @@ Partial Public Class DrareNexLiveLinker
                 End If
 
             Loop
+            SQLFreeEnv(hEnv)
         End If
 
         ' This is reached only when no error was raised. The handler below logs and leaves without
@@ -69,7 +70,7 @@ MyEventLogError:
     ''' <summary>
     ''' Two passes. First, local jobs not yet on the web service are uploaded. Then the server list
     ''' is fetched again, and each job where this mover holds a role is linked to a local job and
-    ''' its sections exchanged. Any exception ends the pass with nothing logged, and changes already
+    ''' its sections exchanged. Any exception ends the pass and is logged, and changes already
     ''' made on either side stay.
     ''' </summary>
     Private Sub SynchronizeJob()
@@ -319,7 +320,7 @@ MyEventLogError:
                 End If
             End If
         Catch ex As Exception
-
+            MMLEventLog.WriteEntry("DrareNex Live error synchronising jobs details: " + ex.Message)
         End Try
 
     End Sub

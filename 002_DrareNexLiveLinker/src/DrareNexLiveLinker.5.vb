@@ -9,9 +9,9 @@ Partial Public Class DrareNexLiveLinker
 
     ''' <summary>
     ''' Reads every job row the server reports and builds one JobSync per row. It returns a list
-    ''' with at least one item when rows came back. It returns Nothing when the table is missing,
-    ''' has no rows, or any step throws. Callers must test for Nothing before iterating, and they
-    ''' cannot tell "no jobs" apart from "fetch failed".
+    ''' with at least one item when rows came back. It returns Nothing when the table is missing
+    ''' or has no rows, and passes on the exception when any step throws. Callers must test for
+    ''' Nothing before iterating.
     ''' </summary>
     Private Function JobUploadedOnServer() As List(Of JobSync)
         ' The list is returned only after the last row has been read. A failure partway through
@@ -272,9 +272,9 @@ Partial Public Class DrareNexLiveLinker
                 Return Nothing
             End If
         Catch ex As Exception
-            ' The exception is not rethrown or recorded here. The caller receives the same Nothing
-            ' as for an empty table, whether the read, a column lookup or a conversion failed.
-            Return Nothing
+            ' The caller gets the exception, so a failed read, column lookup or conversion is not
+            ' taken for an empty table, which would have every local job sent again.
+            Throw
         End Try
     End Function
 

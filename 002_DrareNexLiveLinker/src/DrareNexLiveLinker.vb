@@ -21,6 +21,7 @@ Partial Public Class DrareNexLiveLinker
     Friend WithEvents Timer As System.Timers.Timer
     Private Declare Function SQLDataSources Lib "ODBC32.DLL" (ByVal henv As IntPtr, ByVal fDirection As Short, ByVal szDSN As String, ByVal cbDSNMax As Short, ByRef pcbDSN As Short, ByVal szDescription As String, ByVal cbDescriptionMax As Short, ByRef pcbDescription As Short) As Short
     Private Declare Function SQLAllocEnv Lib "ODBC32.DLL" (ByRef env As IntPtr) As Short
+    Private Declare Function SQLFreeEnv Lib "ODBC32.DLL" (ByVal env As IntPtr) As Short
     Private Declare Function SQLConfigDataSource Lib "ODBCCP32.DLL" (ByVal hwndParent As Integer, ByVal ByValfRequest As Integer, ByVal lpszDriver As String, ByVal lpszAttributes As String) As Integer
 
 
@@ -93,6 +94,7 @@ Partial Public Class DrareNexLiveLinker
 
 
             Loop
+            SQLFreeEnv(henv)
         End If
 
         ' The timer starts only after every matching data source has had its questions uploaded.
@@ -131,7 +133,8 @@ ErrorHandler:
     End Sub
     ''' <summary>
     ''' Uploads the three quality-control tables for one data source as ADO XML in a single
-    ''' SetQuestions call. Any error is logged, and the connection is closed on both paths.
+    ''' SetQuestions call. Any error is logged, and the connection, if it opened, is closed on both
+    ''' paths.
     ''' </summary>
     Public Sub QuestionsToXml(ByVal DSNName As String)
 
@@ -227,13 +230,13 @@ ErrorHandler:
 ErrorHandler:
         MMLEventLog.WriteEntry("DrareNex Live Error reported: " & Err.Description & " (" & Err.Number & " from " & Err.Source & ")")
 Done:
-        MovecoConn.Close()
+        If MovecoConn.State = ObjectStateEnum.adStateOpen Then MovecoConn.Close()
 
     End Sub
     ''' <summary>
     ''' Imports, in this order, new enquiries into tblClient, questionnaire answers into
     ''' tblJobQualityControl, and client feedback into tblJob. All of it uses one connection that is
-    ''' closed at Done.
+    ''' closed at Done, if it opened.
     ''' </summary>
     Public Sub RunImport(ByVal DSNName As String)
 
@@ -343,7 +346,7 @@ Done:
                     rsMovecoRef.Fields("RemovalPeriod").Value = .Fields("RemovalPeriod").Value
                     rsMovecoRef.Fields("DCompanyName").Value = .Fields("DCompanyName").Value
                     rsMovecoRef.Fields("DTitle").Value = .Fields("DTitle").Value
-                    rsMovecoRef.Fields("DFirstName").Value = .Fields("FirstName").Value
+                    rsMovecoRef.Fields("DFirstName").Value = .Fields("DFirstName").Value
                     rsMovecoRef.Fields("DSurname").Value = .Fields("DSurname").Value
                     rsMovecoRef.Fields("DPosition").Value = .Fields("DPosition").Value
                     rsMovecoRef.Fields("DAddress1").Value = .Fields("DAddress1").Value
@@ -434,11 +437,11 @@ Done:
 ErrorHandler:
         MMLEventLog.WriteEntry("DrareNex Live Error reported: " & Err.Description & " (" & Err.Number & " from " & Err.Source & ")")
 Done:
-        MovecoConn.Close()
+        If MovecoConn.State = ObjectStateEnum.adStateOpen Then MovecoConn.Close()
 
     End Sub
     ''' <summary>
-    ''' Rebuilds a recordset from ADO-persisted XML text. On any failure the exception is caught and
+    ''' Rebuilds a recordset from ADO-persisted XML text. On any failure the exception is logged and
     ''' the recordset comes back unopened, so the caller's first .EOF check raises an error into its
     ''' own handler.
     ''' </summary>
@@ -455,6 +458,7 @@ Done:
             oStream.Close()
             oStream = Nothing
         Catch ex As Exception
+            MMLEventLog.WriteEntry("DrareNex Live Error reported: " & Err.Description & " (" & Err.Number & " from " & Err.Source & ")")
         End Try
         Return rs
     End Function
