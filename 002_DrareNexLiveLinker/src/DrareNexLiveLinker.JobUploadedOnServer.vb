@@ -1,6 +1,6 @@
 Imports System.ServiceProcess
-Imports DrareNexLiveLinker.ADODB
-Imports DrareNexLiveLinker.DrareNexLiveLinkerServices
+Imports ADODB
+Imports WindowsApplication1.DrareNexLiveServer
 Imports System.ServiceModel
 Partial Public Class DrareNexLiveLinker
 
