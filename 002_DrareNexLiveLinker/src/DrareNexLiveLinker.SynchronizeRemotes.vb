@@ -275,9 +275,7 @@ Partial Public Class DrareNexLiveLinker
         ' ShippingAgentID, ShippingLineID, ShippingConID and ShippingAgentDestID that the uploads
         ' send are not used here. The argument order must track JobInsert's parameter list
         ' exactly, because most neighbours are strings or dates and a shift would still compile.
-        ' Some names differ only in case from the upload type (Acnid, IataRate, MawbNo,
-        ' NetWeightLbs); Visual Basic ignores case, so they bind to the same members. ret goes
-        ' last so JobInsert can write its result into it.
+        ' ret goes last so JobInsert can write its result into it.
         linq.JobInsert(objJobSync.JobTypeID, _
                        objJobSync.JobRefID, _
                        objJobSync.ClientID, _
@@ -383,7 +381,7 @@ Partial Public Class DrareNexLiveLinker
                        objJobSync.Vessel, _
                        objJobSync.VesselVoyageNo, _
                        objJobSync.BookingRef, _
-                       objJobSync.Acnid, _
+                       objJobSync.ACNID, _
                        objJobSync.BillOfLading, _
                        objJobSync.LoadingDate, _
                        objJobSync.PortDepartureCode, _
@@ -401,19 +399,19 @@ Partial Public Class DrareNexLiveLinker
                        objJobSync.ChargeableVolumeFt, _
                        objJobSync.ChargeableVolumeM, _
                        objJobSync.NetWeight, _
-                       objJobSync.NetWeightLbs, _
+                       objJobSync.NetWeightLBS, _
                        objJobSync.TareWeight, _
-                       objJobSync.TareWeightLbs, _
+                       objJobSync.TareWeightLBS, _
                        objJobSync.GrossWeight, _
-                       objJobSync.GrossWeightLbs, _
+                       objJobSync.GrossWeightLBS, _
                        objJobSync.VolumetricWeight, _
-                       objJobSync.VolumetricWeightLbs, _
+                       objJobSync.VolumetricWeightLBS, _
                        objJobSync.ChargeableWeight, _
-                       objJobSync.ChargeableWeightLbs, _
+                       objJobSync.ChargeableWeightLBS, _
                        objJobSync.ShippingContainerNo, _
                        objJobSync.ShippingContainerTime, _
                        objJobSync.ContainerSealNo, _
-                       objJobSync.ContainerIsoType, _
+                       objJobSync.ContainerISOType, _
                        objJobSync.ContainerMode, _
                        objJobSync.GroupageNo, _
                        objJobSync.AgentFaxedDate, _
@@ -425,8 +423,8 @@ Partial Public Class DrareNexLiveLinker
                        objJobSync.HouseBillNo, _
                        objJobSync.MasterHouseBillNo, _
                        objJobSync.OceanBillNo, _
-                       objJobSync.MawbNo, _
-                       objJobSync.HawbNo, _
+                       objJobSync.MAWBNo, _
+                       objJobSync.HAWBNo, _
                        objJobSync.C3FormSent, _
                        objJobSync.Duty, _
                        objJobSync.ClearedDate, _
@@ -447,7 +445,7 @@ Partial Public Class DrareNexLiveLinker
                        objJobSync.CustomsRegNo, _
                        objJobSync.AirwaybillNotes1, _
                        objJobSync.AirwaybillNotes2, _
-                       objJobSync.IataRate, _
+                       objJobSync.IATARate, _
                        objJobSync.ClientPassportNumber, _
                        objJobSync.ClientPassportCode, _
                        objJobSync.ClientPassportAuthority, _
@@ -466,7 +464,7 @@ Partial Public Class DrareNexLiveLinker
                        objJobSync.CustomsFormReceivedDate, _
                        objJobSync.ShipmentMovedToStore, _
                        objJobSync.ShipmentMovedToStoreDate, _
-                       objJobSync.NesCertificateNumber, _
+                       objJobSync.NESCertificateNumber, _
                        objJobSync.FlightTransferDate, _
                        objJobSync.FlightTransferNo, _
                        objJobSync.CustomsExceptions, _

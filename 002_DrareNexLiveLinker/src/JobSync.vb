@@ -1333,13 +1333,7 @@ Public Class JobSync
         End Set
     End Property
 
-    ''' <summary>
-    ''' The property is cased Acnid while the field is _ACNID. Visual Basic identifiers are
-    ''' case-insensitive, so the compiler treats these as the same name. Reflection and anything
-    ''' that binds by member name sees the property's casing, though, so renaming a property changes
-    ''' the name that code sees.
-    ''' </summary>
-    Public Property Acnid() As String
+    Public Property ACNID() As String
         Get
             Return _ACNID
         End Get
@@ -1504,11 +1498,7 @@ Public Class JobSync
         End Set
     End Property
 
-    ''' <summary>
-    ''' The property is cased Lbs while the field is LBS. Only the property's casing is visible to
-    ''' code that binds by member name; this applies to all the LBS pairs below.
-    ''' </summary>
-    Public Property NetWeightLbs() As Nullable(Of Single)
+    Public Property NetWeightLBS() As Nullable(Of Single)
         Get
             Return _NetWeightLBS
         End Get
@@ -1526,7 +1516,7 @@ Public Class JobSync
         End Set
     End Property
 
-    Public Property TareWeightLbs() As Nullable(Of Single)
+    Public Property TareWeightLBS() As Nullable(Of Single)
         Get
             Return _TareWeightLBS
         End Get
@@ -1544,7 +1534,7 @@ Public Class JobSync
         End Set
     End Property
 
-    Public Property GrossWeightLbs() As Nullable(Of Single)
+    Public Property GrossWeightLBS() As Nullable(Of Single)
         Get
             Return _GrossWeightLBS
         End Get
@@ -1562,7 +1552,7 @@ Public Class JobSync
         End Set
     End Property
 
-    Public Property VolumetricWeightLbs() As Nullable(Of Single)
+    Public Property VolumetricWeightLBS() As Nullable(Of Single)
         Get
             Return _VolumetricWeightLBS
         End Get
@@ -1580,7 +1570,7 @@ Public Class JobSync
         End Set
     End Property
 
-    Public Property ChargeableWeightLbs() As Nullable(Of Single)
+    Public Property ChargeableWeightLBS() As Nullable(Of Single)
         Get
             Return _ChargeableWeightLBS
         End Get
@@ -1616,11 +1606,7 @@ Public Class JobSync
         End Set
     End Property
 
-    ''' <summary>
-    ''' The property is cased ContainerIsoType while the field is _ContainerISOType. Code that binds
-    ''' by member name sees the property's casing.
-    ''' </summary>
-    Public Property ContainerIsoType() As String
+    Public Property ContainerISOType() As String
         Get
             Return _ContainerISOType
         End Get
@@ -1728,11 +1714,7 @@ Public Class JobSync
         End Set
     End Property
 
-    ''' <summary>
-    ''' MawbNo and HawbNo use different casing from their fields _MAWBNo and _HAWBNo. The property
-    ''' names are the ones visible to code that binds by member name.
-    ''' </summary>
-    Public Property MawbNo() As String
+    Public Property MAWBNo() As String
         Get
             Return _MAWBNo
         End Get
@@ -1741,7 +1723,7 @@ Public Class JobSync
         End Set
     End Property
 
-    Public Property HawbNo() As String
+    Public Property HAWBNo() As String
         Get
             Return _HAWBNo
         End Get
@@ -1931,10 +1913,9 @@ Public Class JobSync
     End Property
 
     ''' <summary>
-    ''' IataRate is text, not a number, so nothing here parses it or does arithmetic with it. Its
-    ''' casing differs from the field _IATARate.
+    ''' IATARate is text, not a number, so nothing here parses it or does arithmetic with it.
     ''' </summary>
-    Public Property IataRate() As String
+    Public Property IATARate() As String
         Get
             Return _IATARate
         End Get
@@ -2111,11 +2092,7 @@ Public Class JobSync
         End Set
     End Property
 
-    ''' <summary>
-    ''' The property is cased NesCertificateNumber while the field is _NESCertificateNumber. Code
-    ''' that binds by member name sees the property's casing.
-    ''' </summary>
-    Public Property NesCertificateNumber() As String
+    Public Property NESCertificateNumber() As String
         Get
             Return _NESCertificateNumber
         End Get
