@@ -91,8 +91,8 @@ ErrGetODBCName:
     End Sub
 
     ''' <summary>
-    ''' Uploads the three quality-control tables as ADO XML (Save format 1) so the hosted service
-    ''' holds the same question set as this database.
+    ''' Uploads the three quality-control tables as ADO XML so the hosted service holds the same
+    ''' question set as this database.
     ''' </summary>
     Sub QuestionsToXml(ByVal DSNName As String)
 
@@ -135,7 +135,7 @@ ErrGetODBCName:
         adoConnection.Open("DSN=" & DSNName)
 
         sSQL = "SELECT * FROM tblPreferences"
-        ADORec2.Open(sSQL, adoConnection, 0, 1)
+        ADORec2.Open(sSQL, adoConnection, ADODB.CursorTypeEnum.adOpenForwardOnly, ADODB.LockTypeEnum.adLockReadOnly)
         If Not ADORec2.EOF Then
             ' The field names are scanned first because reading Fields("ClientID") on a database
             ' without that column would raise an error and abandon the upload.
@@ -157,18 +157,18 @@ ErrGetODBCName:
         ADORec2.Close()
         ADORec2 = Nothing
 
-        ADORec.Open("SELECT * FROM tblQualityControlQuestion", adoConnection, 0, 1)
-        ADORec.Save(adoStream1, 1)
+        ADORec.Open("SELECT * FROM tblQualityControlQuestion", adoConnection, ADODB.CursorTypeEnum.adOpenForwardOnly, ADODB.LockTypeEnum.adLockReadOnly)
+        ADORec.Save(adoStream1, ADODB.PersistFormatEnum.adPersistXML)
         ADORec.Close()
         ADORec = Nothing
 
-        ADOtype.Open("SELECT * FROM tblQualityControlQuestionType", adoConnection, 0, 1)
-        ADOtype.Save(adoStream2, 1)
+        ADOtype.Open("SELECT * FROM tblQualityControlQuestionType", adoConnection, ADODB.CursorTypeEnum.adOpenForwardOnly, ADODB.LockTypeEnum.adLockReadOnly)
+        ADOtype.Save(adoStream2, ADODB.PersistFormatEnum.adPersistXML)
         ADOtype.Close()
         ADOtype = Nothing
 
-        ADOAnswer.Open("SELECT * FROM tblQualityControlQuestionTypeAnswer", adoConnection, 0, 1)
-        ADOAnswer.Save(adoStream3, 1)
+        ADOAnswer.Open("SELECT * FROM tblQualityControlQuestionTypeAnswer", adoConnection, ADODB.CursorTypeEnum.adOpenForwardOnly, ADODB.LockTypeEnum.adLockReadOnly)
+        ADOAnswer.Save(adoStream3, ADODB.PersistFormatEnum.adPersistXML)
         ADOAnswer.Close()
         ADOAnswer = Nothing
 
@@ -186,7 +186,7 @@ ErrorHandler:
         MsgBox("DrareNex Live Error reported: " & Err.Description & " (" & Err.Number & " from " & Err.Source & ")")
 
 CloseEverything:
-        If adoConnection.State = 1 Then adoConnection.Close()
+        If adoConnection.State = ADODB.ObjectStateEnum.adStateOpen Then adoConnection.Close()
     End Sub
 
     ''' <summary>
@@ -227,9 +227,7 @@ CloseEverything:
         ADORec2 = New ADODB.Recordset
 
         sSQL = "SELECT * FROM tblPreferences"
-        ' Cursor 0 and lock 1 are forward-only and read-only. The writable recordsets below use 1
-        ' and 3, keyset and optimistic, so AddNew and Update are allowed.
-        ADORec2.Open(sSQL, adoConnection, 0, 1)
+        ADORec2.Open(sSQL, adoConnection, ADODB.CursorTypeEnum.adOpenForwardOnly, ADODB.LockTypeEnum.adLockReadOnly)
         If Not ADORec2.EOF Then
             For i = 0 To ADORec2.Fields.Count - 1
                 If ADORec2.Fields(i).Name = "ClientID" Then
@@ -254,7 +252,7 @@ CloseEverything:
         ADORec3 = New ADODB.Recordset
         ' Only the first tblCompany row is used. With no rows, imported clients get CompanyID 0.
         sSQL = "SELECT CompanyID FROM tblCompany"
-        ADORec3.Open(sSQL, adoConnection, 0, 1)
+        ADORec3.Open(sSQL, adoConnection, ADODB.CursorTypeEnum.adOpenForwardOnly, ADODB.LockTypeEnum.adLockReadOnly)
         If Not ADORec3.EOF Then
             CompanyID = ADORec3.Fields("CompanyID").Value
         End If
@@ -268,7 +266,7 @@ CloseEverything:
         ADORec = RecordsetFromXMLString(XMLOUT)
 
         ADORec2 = New ADODB.Recordset
-        ADORec2.Open("SELECT * FROM tblClient", adoConnection, 1, 3)
+        ADORec2.Open("SELECT * FROM tblClient", adoConnection, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockOptimistic)
 
         Do While Not ADORec Is Nothing AndAlso ADORec.EOF = False  'Loop through export records
 
@@ -345,7 +343,7 @@ CloseEverything:
         ADOQuestion = RecordsetFromXMLString(XMLOUT)
 
         ADORec3 = New ADODB.Recordset
-        ADORec3.Open("SELECT * FROM tblJobQualityControl", adoConnection, 1, 3)
+        ADORec3.Open("SELECT * FROM tblJobQualityControl", adoConnection, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockOptimistic)
 
         ' RecordsetFromXMLString returns Nothing when the XML cannot be loaded, so this whole step
         ' is skipped in that case.
@@ -359,7 +357,7 @@ CloseEverything:
                 ADORec4 = New ADODB.Recordset
                 ' CLng forces JobID to a number before it is joined into the SQL text. A
                 ' non-numeric value raises an error instead of changing the query.
-                ADORec4.Open("SELECT JobID, QualityProcessed FROM tblJob WHERE JobID = " & CLng(ADOQuestion.Fields("JobID").Value), adoConnection, 1, 3)
+                ADORec4.Open("SELECT JobID, QualityProcessed FROM tblJob WHERE JobID = " & CLng(ADOQuestion.Fields("JobID").Value), adoConnection, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockOptimistic)
                 ' When no job matches, the flag is skipped but the answer row is still inserted.
                 If Not ADORec4.EOF Then
                     ' -1 is True in the VB/Access boolean convention.
@@ -392,7 +390,7 @@ CloseEverything:
             Do While ADOComment.EOF = False
 
                 ADORec4 = New ADODB.Recordset
-                ADORec4.Open("SELECT JobID, QualityClientFeedback FROM tblJob WHERE JobID = " & CLng(ADOComment.Fields("JobID").Value), adoConnection, 1, 3)
+                ADORec4.Open("SELECT JobID, QualityClientFeedback FROM tblJob WHERE JobID = " & CLng(ADOComment.Fields("JobID").Value), adoConnection, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockOptimistic)
                 If Not ADORec4.EOF Then
                     ' ToString turns a null comment into an empty string, so QualityClientFeedback
                     ' is overwritten with blank rather than left unchanged.
@@ -416,7 +414,7 @@ ErrorHandler:
         MsgBox("DrareNex Live Error reported: " & Err.Description & " (" & Err.Number & " from " & Err.Source & ")")
 
 Closedb:
-        If adoConnection.State = 1 Then adoConnection.Close()
+        If adoConnection.State = ADODB.ObjectStateEnum.adStateOpen Then adoConnection.Close()
     End Sub
     ''' <summary>
     ''' Returns Nothing if the stream cannot be written or the recordset cannot be opened from it.
@@ -437,7 +435,7 @@ Closedb:
             ' would read nothing.
             adoStream.Position = 0
             '2. Open a datasource with that stream
-            adoPrimaryRS.Open(adoStream, , 2, 1)
+            adoPrimaryRS.Open(adoStream, , ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockReadOnly)
             '3. Close and disconnect
             adoStream.Close()
             adoStream = Nothing

@@ -76,7 +76,7 @@ Partial Public Class DrareNexLiveLinker
                 DR = Space$(1024)
                 'the call to SQLDataSources returns the name of the DSN
                 'and the DSN's Description.
-                Response = SQLDataSources(henv, 1, DSN, 1024, lenDSN, DR, 1024, lenDR)
+                Response = SQLDataSources(henv, SQL_FETCH_NEXT, DSN, 1024, lenDSN, DR, 1024, lenDR)
                 ' Trim removes the padding of the 1024-space buffer. When the call writes no name,
                 ' DSN trims to an empty string and the length test below skips it.
                 DSN = DSN.Trim
