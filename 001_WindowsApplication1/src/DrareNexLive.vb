@@ -22,7 +22,7 @@ Public Class DrareNexLive
     ' .Net component function SQLFreeEnv
     Private Declare Function SQLFreeEnv Lib "ODBC32.DLL" Alias "SQLFreeEnv" (ByVal env As IntPtr) As Short
     ' .Net component function SQLConfigDataSource
-    Private Declare Function SQLConfigDataSource Lib "ODBCCP32.DLL" Alias "SQLConfigDataSource" (ByVal hwndParent As Integer, ByVal ByValfRequest As Integer, <System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.VBByRefStr)> ByRef lpszDriver As String, <System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.VBByRefStr)> ByRef lpszAttributes As String) As Integer
+    Private Declare Function SQLConfigDataSource Lib "ODBCCP32.DLL" Alias "SQLConfigDataSource" (ByVal hwndParent As Integer, ByVal fRequest As Integer, <System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.VBByRefStr)> ByRef lpszDriver As String, <System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.VBByRefStr)> ByRef lpszAttributes As String) As Integer
 
     ' Used with SQLDataSources
     Const SQL_SUCCESS = 0
