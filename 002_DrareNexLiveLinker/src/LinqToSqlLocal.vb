@@ -41,14 +41,11 @@ Public Class LinqToSqlLocal
     ''' </summary>
     Public Function DrareNexCompanyIDGet() As tblCompany
 
-        Dim myCompany As tblCompany
-
         Try
 
             ' No ordering is applied, so if the table ever holds more than one row, the row
             ' returned is whichever the database yields first.
-            myCompany = (From c As tblCompany In dc.tblCompanies Select c).FirstOrDefault()
-            Return myCompany
+            Return (From c As tblCompany In dc.tblCompanies Select c).FirstOrDefault()
 
         Catch ex As Exception
             Return Nothing
@@ -110,14 +107,10 @@ Public Class LinqToSqlLocal
 #End Region
 
     Public Function LocalJobByJobID(ByVal JobID As Integer) As qryJobDetailsFull
-        Dim Job As qryJobDetailsFull
-
         ' SingleOrDefault gives Nothing when no job has this ID and throws if more than one row
         ' matches. This method has no Try, so that exception, and any database error, reaches the
         ' caller.
-        Job = (From j In dc.qryJobDetailsFulls Where j.JobID = JobID Select j).SingleOrDefault()
-
-        Return Job
+        Return (From j In dc.qryJobDetailsFulls Where j.JobID = JobID Select j).SingleOrDefault()
 
     End Function
 
@@ -129,8 +122,6 @@ Public Class LinqToSqlLocal
     ''' local job ID from the procedure, or 0 if anything throws.
     ''' </summary>
     Public Function LocalJobUpdateByOriginAgent(ByVal intLocalJobID As Integer, ByVal objJobSync As JobSync) As Integer
-
-        Dim intReturnedLocalJobID As Integer
 
         Try
 
@@ -158,9 +149,7 @@ Public Class LinqToSqlLocal
 
             ' The procedure sets returnID during the call above, so it must be read after that
             ' call and not before.
-            intReturnedLocalJobID = returnID
-
-            Return intReturnedLocalJobID
+            Return returnID
 
         Catch ex As Exception
             ' A 0 result covers every failure, including an agent lookup or procedure error.
@@ -213,8 +202,6 @@ Public Class LinqToSqlLocal
     ''' </summary>
     Public Function LocalJobUpdateByConsolidatorAgent(ByVal intLocalJobID As Integer, ByVal objJobSync As JobSync) As Integer
 
-        Dim intReturnedLocalJobID As Integer
-
         Try
 
             ' The transit mover becomes the shipping line ID. The destination mover becomes the
@@ -231,9 +218,7 @@ Public Class LinqToSqlLocal
                 returnID)
 
             ' The value is set by the consolidator procedure through the shared field.
-            intReturnedLocalJobID = returnID
-
-            Return intReturnedLocalJobID
+            Return returnID
 
         Catch ex As Exception
             Return 0
@@ -252,8 +237,6 @@ Public Class LinqToSqlLocal
     ''' </summary>
     Public Function LocalJobUpdateByDestinationAgent(ByVal intLocalJobID As Integer, ByVal objJobSync As JobSync) As Integer
 
-        Dim intReturnedLocalJobID As Integer
-
         Try
 
             dc.usp_UpdatetblJobByDestinationAgent( _
@@ -261,9 +244,7 @@ Public Class LinqToSqlLocal
                 objJobSync.ActualArrivalDate, objJobSync.ContainerClearedToWarehouseDate, objJobSync.DeliveryDateOffered, objJobSync.DeliveryDateAgreed, objJobSync.ShipmentMovedToStore, objJobSync.ShipmentMovedToStoreDate, objJobSync.CustomsExceptions, returnID)
 
             ' The value is set by the destination procedure through the shared field.
-            intReturnedLocalJobID = returnID
-
-            Return intReturnedLocalJobID
+            Return returnID
 
         Catch ex As Exception
             Return 0
