@@ -101,7 +101,6 @@ ErrGetODBCName:
         Dim ADOtype As ADODB.Recordset
         Dim ADOAnswer As ADODB.Recordset
         Dim adoConnection As ADODB.Connection
-        Dim adoStream As ADODB.Stream
         Dim adoStream1 As ADODB.Stream
         Dim adoStream2 As ADODB.Stream
         Dim adoStream3 As ADODB.Stream
@@ -122,7 +121,6 @@ ErrGetODBCName:
         ADOtype = New ADODB.Recordset
         ADOAnswer = New ADODB.Recordset
         adoConnection = New ADODB.Connection
-        adoStream = New ADODB.Stream
         adoStream1 = New ADODB.Stream
         adoStream2 = New ADODB.Stream
         adoStream3 = New ADODB.Stream
@@ -196,7 +194,6 @@ CloseEverything:
     ''' </summary>
     Sub RunImport(ByVal DSNName As String)
 
-        Dim adocmd As ADODB.Recordset
         Dim ADORec As ADODB.Recordset
         Dim ADORec2 As ADODB.Recordset
         Dim ADOQuestion As ADODB.Recordset
@@ -220,8 +217,6 @@ CloseEverything:
         ' open connection to master DB
         adoConnection = New ADODB.Connection
         adoConnection.Open("DSN=" & DSNName)
-
-        adocmd = New ADODB.Recordset
 
         ' Get the mover company ID
         ADORec2 = New ADODB.Recordset

@@ -16,23 +16,15 @@ Partial Public Class DrareNexLiveLinker
         Dim hEnv As IntPtr 'VB ENV HANDLE
         Dim DsName As String
         Dim Ret As Integer
-        Dim DSStr As String
         Dim Desc As String
         Dim DsNameLen As Integer
         Dim DescLen As Integer
-        Dim ODBC_FETCH_FIRST As Integer
-        Dim ODBC_FETCH_NEXT As Integer
-        Dim SQL_SUCCESS As Integer
-        DSStr = "Microsoft Access - dBase Files"
         Ret = SQLAllocEnv(hEnv)
         ' -1 is SQL_ERROR, and in that case no data source is scanned.
         If Not Ret = -1 Then
-            ODBC_FETCH_FIRST = 2
-            ODBC_FETCH_NEXT = 1
             Ret = 0
-            ' SQL_SUCCESS is never assigned and stays 0, so the loop runs while SQLDataSources
-            ' returns 0 and stops on the first other result, including the end of the data source
-            ' list.
+            ' The loop runs while SQLDataSources returns SQL_SUCCESS and stops on the first other
+            ' result, including the end of the data source list.
             Do While Ret = SQL_SUCCESS
 
                 ' The buffers are refilled on every call and must be at least as long as the 1024
@@ -41,7 +33,7 @@ Partial Public Class DrareNexLiveLinker
                 Desc = Space$(1024)
                 ' The first SQL_FETCH_NEXT call on a fresh environment returns the first data
                 ' source, so the walk begins at the start of the list.
-                Ret = SQLDataSources(hEnv, ODBC_FETCH_NEXT, DsName, 1024, DsNameLen, Desc, 1024, DescLen)
+                Ret = SQLDataSources(hEnv, SQL_FETCH_NEXT, DsName, 1024, DsNameLen, Desc, 1024, DescLen)
                 DsName = DsName.Trim()
                 Desc = Desc.Trim()
                 ' The length check keeps Substring from throwing on names shorter than the

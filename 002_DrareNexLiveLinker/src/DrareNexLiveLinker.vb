@@ -52,9 +52,6 @@ Partial Public Class DrareNexLiveLinker
         Dim DR As String
         Dim Response As Short
         Dim henv As IntPtr ' Handle Environment Variable
-        Dim DSNItem As String
-        Dim DSNDesc As String
-        Dim I As Integer
         Dim lenDSN As Short
         Dim lenDR As Short
 
@@ -145,7 +142,6 @@ ErrorHandler:
         Dim rsQQT As Recordset = New RecordsetClass
         Dim rsQQTA As Recordset = New RecordsetClass
         Dim MovecoConn As Connection = New ConnectionClass
-        Dim objStom As Stream = New Stream
         Dim objStome As Stream = New Stream
         Dim objStomt As Stream = New Stream
         Dim objStomta As Stream = New Stream
@@ -153,7 +149,6 @@ ErrorHandler:
         Dim xmlMoveCo As String
         Dim xmlMoveComt As String
         Dim xmlMoveComta As String
-        Dim Questions As String
         Dim ClientCompanyID As Integer
         Dim ClientCompanyIDExists As Boolean
 
@@ -245,9 +240,7 @@ Done:
         Dim rsMovecoRef As Recordset = New RecordsetClass
         Dim rsMovecoEnquiries As Recordset = New RecordsetClass
         Dim rsJobs As Recordset = New RecordsetClass
-        Dim rsNewJobs As Recordset = New Recordset
         Dim rsMovecoComments As Recordset = New RecordsetClass
-        Dim rsUpdateComments As Recordset = New RecordsetClass
         Dim rsMovecoQuestions As Recordset = New RecordsetClass
         Dim rsJobQuestions As Recordset = New RecordsetClass
         Dim ws As New Service1SoapClient
@@ -255,7 +248,6 @@ Done:
         Dim sClientCompany As Recordset = New Recordset
         Dim xml As String
         Dim Movecoxml As String
-        Dim ClientCompanyName As String
         Dim ClientCompanyID As Integer
         Dim CompanyID As Integer
         Dim ClientCompanyIDExists As Boolean
